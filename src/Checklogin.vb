@@ -1,0 +1,184 @@
+Public Class CheckLogin
+    Public lastjobsucceded As Boolean = False
+    Public Property errordetails As String = ""
+    Public Property connectfailed As Boolean = False
+    Public Property loginfailed As Boolean = False
+    Public Function PerformLogin(ByVal server As String, ByVal port As Integer, ByVal username As String, ByVal pass As String, ByVal enablessl As Boolean, ByVal enabletls As Boolean) As Boolean
+        Dim success As Boolean
+        If port = 143 Or port = 993 Then
+            Dim imapl1 As New Chilkat.Imap
+            success = imapl1.UnlockComponent("YOUR-CHILKAT-UNLOCK-CODE")
+            imapl1.Port = port
+            imapl1.Ssl = enablessl
+            imapl1.StartTls = enabletls
+            success = imapl1.Connect(server)
+            If (success <> True) Then
+                errordetails = ("Connection failed." & vbCrLf & imapl1.LastErrorText)
+                connectfailed = True
+                Return False
+            Else
+                If server = "imap.mail.yahoo.com" Then
+                    Dim tmp0 As String
+                    tmp0 = imapl1.SendRawCommand("ID (" & ControlChars.Quote & "GUID" & ControlChars.Quote & " " & ControlChars.Quote & "1" & ControlChars.Quote & ")")
+                    If tmp0 = Nothing Then
+                        errordetails = ("Raw response failed." & vbCrLf & imapl1.LastErrorText)
+                        connectfailed = True
+                        Return False
+                    End If
+                End If
+            End If
+            success = imapl1.Login(username, pass)
+            If (success <> True) Then
+                errordetails = ("Login failed." & vbCrLf & imapl1.LastErrorText)
+                loginfailed = True
+                Return False
+            Else
+                Return True
+            End If
+        Else
+            Dim MailMan As New Chilkat.MailMan
+            success = MailMan.UnlockComponent("YOUR-CHILKAT-UNLOCK-CODE")
+            MailMan.MailPort = port
+            MailMan.MailHost = server
+            MailMan.PopUsername = username
+            MailMan.PopPassword = pass
+            MailMan.PopSsl = enablessl
+            MailMan.Pop3Stls = enabletls
+
+            success = MailMan.Pop3Connect()
+            If (success <> True) Then
+                errordetails = ("Connection failed." & vbCrLf & MailMan.LastErrorText)
+                connectfailed = True
+                Return False
+            Else
+                success = MailMan.Pop3Authenticate()
+                If (success <> True) Then
+                    errordetails = ("Login failed." & vbCrLf & MailMan.LastErrorText)
+                    loginfailed = True
+                    Return False
+                Else
+                    MailMan.Pop3EndSession()
+                    Return True
+                End If
+
+            End If
+        End If
+    End Function
+
+    Public Function GetFolderList(ByVal server As String, ByVal port As Integer, ByVal username As String, ByVal pass As String, ByVal enablessl As Boolean, ByVal enabletls As Boolean) As String
+        Dim useraccounts As String
+
+        Dim imap As New Chilkat.Imap
+        Dim success As Boolean = imap.UnlockComponent("YOUR-CHILKAT-UNLOCK-CODE")
+
+        Dim foldernames As String = ""
+
+        Dim bUseSsl As Boolean = enablessl
+        imap.Ssl = enablessl
+        imap.StartTls = enabletls
+
+        imap.Port = port
+
+        success = imap.Connect(server)
+        If (success <> True) Then
+            Return "Connect failed. Contact with support team to get correct POP/IMAP settings."
+        End If
+
+        'sets username and pass
+        success = imap.Login(username, pass)
+        If (success <> True) Then
+            Return "Login failed. Check your password and try again."
+        End If
+
+        Dim folderName As String = ""
+        Dim wildcard As String = "*"
+
+        Dim bSubscribedOnly As Boolean = False
+
+        Dim bs As Chilkat.Mailboxes
+        bs = imap.ListMailboxes(folderName, wildcard)
+        If (imap.LastMethodSuccess <> True) Then
+            Return "Mailbox listing failed"
+        End If
+
+        'just gets a list of folders.
+        Dim i As Integer
+
+        For i = 0 To bs.Count - 1
+            If foldernames = "" Then
+                foldernames = bs.GetName(i)
+            Else
+                foldernames = foldernames & "," & bs.GetName(i)
+            End If
+            
+        Next i
+
+        'disconnects imap
+
+        success = imap.Disconnect()
+        lastjobsucceded = True
+        useraccounts = foldernames
+        Return useraccounts
+
+    End Function
+
+    Public Function GetFolderListOAuth(ByVal server As String, ByVal username As String, ByVal pass As String) As String
+        Dim useraccounts As String
+
+        Dim imap As New Chilkat.Imap
+        Dim success As Boolean = imap.UnlockComponent("YOUR-CHILKAT-UNLOCK-CODE")
+
+        Dim foldernames As String = ""
+
+        Dim bUseSsl As Boolean = True
+        imap.Ssl = True
+
+        imap.Port = 993
+
+        success = imap.Connect(server)
+        If (success <> True) Then
+            Return "Imap Connect Failed" & vbCrLf & imap.LastErrorText
+        End If
+
+        'set the auth method
+        imap.AuthMethod = "XOAUTH2"
+
+        'sets username and pass
+        success = imap.Login(username, pass)
+        If (success <> True) Then
+
+            Return "Login Failed" & vbCrLf & imap.LastErrorText
+        End If
+
+        Dim folderName As String = ""
+        Dim wildcard As String = "*"
+
+        Dim bSubscribedOnly As Boolean = False
+
+        Dim bs As Chilkat.Mailboxes
+        bs = imap.ListMailboxes(folderName, wildcard)
+        If (imap.LastMethodSuccess <> True) Then
+            Return "Mailbox listing failed" & vbCrLf & imap.LastErrorText
+        End If
+
+        'just gets a list of folders.
+        Dim i As Integer
+
+        For i = 0 To bs.Count - 1
+            If foldernames = "" Then
+                foldernames = bs.GetName(i)
+            Else
+                foldernames = foldernames & "," & bs.GetName(i)
+            End If
+
+        Next i
+
+        'disconnects imap
+
+        success = imap.Disconnect()
+        lastjobsucceded = True
+        useraccounts = foldernames
+        Return useraccounts
+
+    End Function
+End Class
