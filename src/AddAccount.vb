@@ -31,7 +31,7 @@ Public Class AddAccount
                 Next
             End If
             ' get database path from connectionstring in app.config
-            Dim Accesspath = My.Settings.AccountStoreConnectionString
+            Dim Accesspath = My.Settings.Default.AccountStoreConnectionString
             Dim oleConnection As OleDb.OleDbConnection
             ' create oleconnection object 
             oleConnection = New OleDb.OleDbConnection(Accesspath)
@@ -88,7 +88,7 @@ Public Class AddAccount
                 Dim emailarray() As String = email.Split("@")
                 Dim domain As String = LCase(emailarray(1))
                 ' check for domain in datatable to get server,port,ssl settings
-                Dim Accesspath = My.Settings.AccountStoreConnectionString
+                Dim Accesspath = My.Settings.Default.AccountStoreConnectionString
                 Dim oleConnection As OleDb.OleDbConnection = New OleDb.OleDbConnection(Accesspath)
                 ' open oleconnection object
                 oleConnection.Open()
