@@ -24,6 +24,8 @@ Namespace XtraSplashScreen
         Public Sub ShowWaitForm()
             waitForm = CType(Activator.CreateInstance(waitFormType), Form)
             waitForm.Show(parentForm)
+            ' The work that follows holds this thread: let the form appear and paint first.
+            Application.DoEvents()
             waitForm.Refresh()
         End Sub
 
