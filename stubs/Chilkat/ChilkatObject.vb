@@ -70,11 +70,13 @@ Public Class StringArray
     End Function
 
     Public Function Contains(str As String) As Boolean
-        Return strings.Contains(str)
+        Return Run(Function() strings.Contains(str), False)
     End Function
 
     Public Function Append(str As String) As Boolean
-        strings.Add(str)
-        Return True
+        Return Run(Function()
+                       strings.Add(str)
+                       Return True
+                   End Function, False)
     End Function
 End Class

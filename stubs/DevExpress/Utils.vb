@@ -23,7 +23,6 @@ Namespace Utils
     End Enum
 
     Public Enum HorzAlignment
-        [Default]
         Near
         Center
         Far
