@@ -20,6 +20,9 @@ Public Class RegisterTests
 
     <Fact>
     Public Sub CheckWith20CharactersSavesTheComputerKeyAndStaysUnlicensed()
+        ' Values saved by an earlier run must not satisfy the assertions below.
+        Dim before As New My.Settings With {.lickey = "", .mainllkey = ""}
+        before.Save()
         Dim form = Shown(New Register())
         form.TextEdit1.Text = "ABCD-EFGH-IJKL-MNOPQ"
         Dim messages = Answer(Sub() form.SimpleButton2.PerformClick())
