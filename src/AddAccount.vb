@@ -12,6 +12,11 @@ Public Class AddAccount
 
         ' validate required fields
         If DxValidationProvider1.Validate() Then
+            ' An address without "@" has no domain to store, so it is refused as in Get Settings.
+            If LookUpEdit1.Text.Contains("@") = False Then
+                XtraMessageBox.Show("You must enter a valid account email.", "Extract Any Mail Ultimate", MessageBoxButtons.OK)
+                Return
+            End If
             ' The password is encrypted once here, and both the stored row and the tree node get
             ' only this encrypted form.
             Dim encpassword As String = EncryptionClass.Encrypt(TextEdit2.Text, "ENCRYPTION_KEY_PLACEHOLDER")
@@ -37,40 +42,43 @@ Public Class AddAccount
             oleConnection = New OleDb.OleDbConnection(Accesspath)
             ' open oleconnection object
             oleConnection.Open()
-            ' avoid adding existing account again
-            Dim q As String = "SELECT COUNT(AccName) as AccountNumber FROM Table1 WHERE AccName=? AND Custom2='Plain'"
-            Dim cmd1 As OleDb.OleDbCommand = New OleDb.OleDbCommand(q, oleConnection)
-            cmd1.Parameters.AddWithValue("@AccName", LookUpEdit1.Text)
-            Dim countcheck As Integer = cmd1.ExecuteScalar()
-            ' An address already stored as a Plain account gets no second row, but it is still
-            ' listed again in the main window.
-            If countcheck > 0 Then
-                Dim newtreelist2child As DevExpress.XtraTreeList.Nodes.TreeListNode = Nothing
-                Dim obj5 As New CheckAccountType
-                ' This node must keep the same column order as the one added after a fresh insert:
-                ' name, server, port, encrypted password, SSL, TLS, "0", "0", account type from
-                ' the port, folders, "Plain".
-                Form1.TreeList2.AppendNode(New Object() {LookUpEdit1.Text, TextEdit3.Text, SpinEdit1.Value, encpassword, CheckEdit1.Checked, CheckEdit4.Checked, "0", "0", obj5.returnacctype(SpinEdit1.Value), selectedfolders, "Plain"}, newtreelist2child)
-            Else
-                ' insert info into database
-                Dim SqlQuery As String = "INSERT INTO Table1 (AccName, AccPass, Popserver, Popport, EnableSSL, EnableTLS, Custom1, Custom2, Custom3) VALUES (?,?,?,'" & SpinEdit1.Value & "','" & CheckEdit1.Checked & "','" & CheckEdit4.Checked & "',?,'Plain',?)"
-                Dim command As New OleDb.OleDbCommand(SqlQuery, oleConnection)
-                command.Parameters.AddWithValue("@AccName", LookUpEdit1.Text)
-                command.Parameters.AddWithValue("@AccPass", encpassword)
-                command.Parameters.AddWithValue("@Popserver", TextEdit3.Text)
-                command.Parameters.AddWithValue("@Custom1", LookUpEdit1.Text.Split("@")(1))
-                command.Parameters.AddWithValue("@Custom3", selectedfolders)
-                Dim rowsAffected As Integer = command.ExecuteNonQuery()
-                If rowsAffected > 0 Then
-                    ' add node in treelist2
+            Try
+                ' avoid adding existing account again
+                Dim q As String = "SELECT COUNT(AccName) as AccountNumber FROM Table1 WHERE AccName=? AND Custom2='Plain'"
+                Dim cmd1 As OleDb.OleDbCommand = New OleDb.OleDbCommand(q, oleConnection)
+                cmd1.Parameters.AddWithValue("@AccName", LookUpEdit1.Text)
+                Dim countcheck As Integer = cmd1.ExecuteScalar()
+                ' An address already stored as a Plain account gets no second row, but it is still
+                ' listed again in the main window.
+                If countcheck > 0 Then
                     Dim newtreelist2child As DevExpress.XtraTreeList.Nodes.TreeListNode = Nothing
                     Dim obj5 As New CheckAccountType
+                    ' This node must keep the same column order as the one added after a fresh insert:
+                    ' name, server, port, encrypted password, SSL, TLS, "0", "0", account type from
+                    ' the port, folders, "Plain".
                     Form1.TreeList2.AppendNode(New Object() {LookUpEdit1.Text, TextEdit3.Text, SpinEdit1.Value, encpassword, CheckEdit1.Checked, CheckEdit4.Checked, "0", "0", obj5.returnacctype(SpinEdit1.Value), selectedfolders, "Plain"}, newtreelist2child)
                 Else
-                    XtraMessageBox.Show("An error occured while entering the data into Account Store. Please contact support team to resolve the issue.", "Extract Any Mail Ultimate", MessageBoxButtons.OK)
+                    ' insert info into database
+                    Dim SqlQuery As String = "INSERT INTO Table1 (AccName, AccPass, Popserver, Popport, EnableSSL, EnableTLS, Custom1, Custom2, Custom3) VALUES (?,?,?,'" & SpinEdit1.Value & "','" & CheckEdit1.Checked & "','" & CheckEdit4.Checked & "',?,'Plain',?)"
+                    Dim command As New OleDb.OleDbCommand(SqlQuery, oleConnection)
+                    command.Parameters.AddWithValue("@AccName", LookUpEdit1.Text)
+                    command.Parameters.AddWithValue("@AccPass", encpassword)
+                    command.Parameters.AddWithValue("@Popserver", TextEdit3.Text)
+                    command.Parameters.AddWithValue("@Custom1", LookUpEdit1.Text.Split("@")(1))
+                    command.Parameters.AddWithValue("@Custom3", selectedfolders)
+                    Dim rowsAffected As Integer = command.ExecuteNonQuery()
+                    If rowsAffected > 0 Then
+                        ' add node in treelist2
+                        Dim newtreelist2child As DevExpress.XtraTreeList.Nodes.TreeListNode = Nothing
+                        Dim obj5 As New CheckAccountType
+                        Form1.TreeList2.AppendNode(New Object() {LookUpEdit1.Text, TextEdit3.Text, SpinEdit1.Value, encpassword, CheckEdit1.Checked, CheckEdit4.Checked, "0", "0", obj5.returnacctype(SpinEdit1.Value), selectedfolders, "Plain"}, newtreelist2child)
+                    Else
+                        XtraMessageBox.Show("An error occured while entering the data into Account Store. Please contact support team to resolve the issue.", "Extract Any Mail Ultimate", MessageBoxButtons.OK)
+                    End If
                 End If
-            End If
-            oleConnection.Close()
+            Finally
+                oleConnection.Close()
+            End Try
             ' The dialog closes after saving even when the insert reported no rows.
             Me.Close()
         End If
@@ -82,6 +90,7 @@ Public Class AddAccount
     ''' from its MX record. Only the first matching Plain row is used.
     ''' </summary>
     Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click
+        Dim oleConnection As OleDb.OleDbConnection = Nothing
         Try
             If validateacc.IsValidEmailAddress(LookUpEdit1.Text) = True Then
                 Dim email As String = LookUpEdit1.Text
@@ -89,7 +98,7 @@ Public Class AddAccount
                 Dim domain As String = LCase(emailarray(1))
                 ' check for domain in datatable to get server,port,ssl settings
                 Dim Accesspath = My.Settings.Default.AccountStoreConnectionString
-                Dim oleConnection As OleDb.OleDbConnection = New OleDb.OleDbConnection(Accesspath)
+                oleConnection = New OleDb.OleDbConnection(Accesspath)
                 ' open oleconnection object
                 oleConnection.Open()
                 Dim sqlquery As String = "SELECT TOP 1 Popserver, Popport, EnableSSL, EnableTLS, Custom1 FROM Table1 WHERE Custom1=? AND Custom2='Plain'"
@@ -132,8 +141,8 @@ Public Class AddAccount
                             CheckEdit4.Checked = dr2.Item(3)
                             XtraMessageBox.Show("Settings loaded.", "Extract Any Mail Ultimate", MessageBoxButtons.OK)
                             TextEdit2.Focus()
-                            dr2.Close()
                         End If
+                        dr2.Close()
                     End If
 
                 End If
@@ -142,6 +151,8 @@ Public Class AddAccount
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If oleConnection IsNot Nothing Then oleConnection.Close()
         End Try
 
     End Sub

@@ -23,6 +23,7 @@ Public Class CheckLogin
                     If tmp0 = Nothing Then
                         errordetails = ("Raw response failed." & vbCrLf & imapl1.LastErrorText)
                         connectfailed = True
+                        imapl1.Disconnect()
                         Return False
                     End If
                 End If
@@ -31,8 +32,10 @@ Public Class CheckLogin
             If (success <> True) Then
                 errordetails = ("Login failed." & vbCrLf & imapl1.LastErrorText)
                 loginfailed = True
+                imapl1.Disconnect()
                 Return False
             Else
+                imapl1.Disconnect()
                 Return True
             End If
         Else
@@ -55,6 +58,7 @@ Public Class CheckLogin
                 If (success <> True) Then
                     errordetails = ("Login failed." & vbCrLf & MailMan.LastErrorText)
                     loginfailed = True
+                    MailMan.Pop3EndSession()
                     Return False
                 Else
                     MailMan.Pop3EndSession()
@@ -87,6 +91,7 @@ Public Class CheckLogin
         'sets username and pass
         success = imap.Login(username, pass)
         If (success <> True) Then
+            imap.Disconnect()
             Return "Login failed. Check your password and try again."
         End If
 
@@ -98,6 +103,7 @@ Public Class CheckLogin
         Dim bs As Chilkat.Mailboxes
         bs = imap.ListMailboxes(folderName, wildcard)
         If (imap.LastMethodSuccess <> True) Then
+            imap.Disconnect()
             Return "Mailbox listing failed"
         End If
 
@@ -146,8 +152,9 @@ Public Class CheckLogin
         'sets username and pass
         success = imap.Login(username, pass)
         If (success <> True) Then
-
-            Return "Login Failed" & vbCrLf & imap.LastErrorText
+            useraccounts = "Login Failed" & vbCrLf & imap.LastErrorText
+            imap.Disconnect()
+            Return useraccounts
         End If
 
         Dim folderName As String = ""
@@ -158,7 +165,9 @@ Public Class CheckLogin
         Dim bs As Chilkat.Mailboxes
         bs = imap.ListMailboxes(folderName, wildcard)
         If (imap.LastMethodSuccess <> True) Then
-            Return "Mailbox listing failed" & vbCrLf & imap.LastErrorText
+            useraccounts = "Mailbox listing failed" & vbCrLf & imap.LastErrorText
+            imap.Disconnect()
+            Return useraccounts
         End If
 
         'just gets a list of folders.

@@ -5,6 +5,8 @@ Imports Mono.Data.Sqlite
 
 Public Class OleDbConnection
     Friend ReadOnly Connection As SqliteConnection
+    ''' <summary>Commands made on this connection: Mono.Data.Sqlite keeps the file open until they are disposed, where closing an OleDb connection releases it.</summary>
+    Friend ReadOnly Commands As New List(Of SqliteCommand)
 
     Public Sub New(connectionString As String)
         Connection = New SqliteConnection("Data Source=" & DataSourcePath(connectionString) & ";FailIfMissing=True")
@@ -15,6 +17,7 @@ Public Class OleDbConnection
     End Sub
 
     Public Sub Close()
+        Commands.ForEach(Sub(command) command.Dispose())
         Connection.Close()
     End Sub
 
@@ -34,6 +37,7 @@ Public Class OleDbCommand
 
     Public Sub New(cmdText As String, connection As OleDbConnection)
         Command = New SqliteCommand(ToSqlite(cmdText), connection.Connection)
+        connection.Commands.Add(Command)
         Parameters = New OleDbParameterCollection(Command)
     End Sub
 

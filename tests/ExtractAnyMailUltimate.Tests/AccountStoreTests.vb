@@ -55,13 +55,17 @@ Public Class AccountStoreTests
     End Sub
 
     <Fact>
-    Public Sub AddAccountWithABlankFieldShowsItsErrorAndAddsNothing()
+    Public Sub AddAccountWithABlankFieldOrNoAtSignShowsItsErrorAndAddsNothing()
         Dim store = FreshAccountStore()
         Dim form = Filled("dan@mailhost.test", "pw", 143)
         form.TextEdit3.Text = ""
         Assert.Empty(Answer(Sub() form.SimpleButton2.PerformClick()))
         Assert.Equal("Server name required.", form.DxValidationProvider1.GetError(form.TextEdit3))
         Assert.Equal("", form.DxValidationProvider1.GetError(form.TextEdit2))
+        Assert.False(form.IsDisposed)
+        form.TextEdit3.Text = Server
+        form.LookUpEdit1.Text = "dan"
+        Assert.Contains("You must enter a valid account email.", Assert.Single(Answer(Sub() form.SimpleButton2.PerformClick())))
         Assert.False(form.IsDisposed)
         Assert.Equal(0, Query(store, "SELECT * FROM Table1").Count)
         form.Close()
@@ -71,10 +75,12 @@ Public Class AccountStoreTests
     Public Sub GetSettingsLoadsByDomainThenByTheMxProvidersDomain()
         Dim store = FreshAccountStore()
         StoreAccount(store, "carol@mailhost.test", "x", "imap.mailhost.test", "993", "True", "False", "mailhost.test", "Plain", "All Folders")
+        Dim held = OpenStoreFiles()
         For Each address In {"dave@mailhost.test", "erin@customer.test"}
             Dim form = Shown(New AddAccount())
             form.LookUpEdit1.Text = address
             Assert.Contains("Settings loaded.", Assert.Single(Answer(Sub() form.SimpleButton3.PerformClick())))
+            Assert.Equal(held, OpenStoreFiles())
             Assert.Equal({"imap.mailhost.test", "993", "True", "False"}, {form.TextEdit3.Text, CStr(form.SpinEdit1.Value), CStr(form.CheckEdit1.Checked), CStr(form.CheckEdit4.Checked)})
             form.Close()
         Next

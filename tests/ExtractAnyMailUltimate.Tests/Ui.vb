@@ -41,6 +41,12 @@ Friend Module Ui
         Return connection
     End Function
 
+    ''' <summary>How many files this process holds open on the account store that FreshAccountStore made.</summary>
+    Function OpenStoreFiles() As Integer
+        Dim store = IO.Path.Combine(CStr(AppDomain.CurrentDomain.GetData("DataDirectory")), "AccountStore.accdb")
+        Return IO.Directory.GetFiles("/proc/self/fd").Where(AddressOf IO.File.Exists).Count(Function(fd) New Mono.Unix.UnixSymbolicLinkInfo(fd).ContentsPath = store)
+    End Function
+
     Function Query(store As OleDb.OleDbConnection, sql As String) As DataRowCollection
         Dim table As New DataTable
         Call New OleDb.OleDbDataAdapter(New OleDb.OleDbCommand(sql, store)).Fill(table)
