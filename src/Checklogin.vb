@@ -6,36 +6,36 @@ Public Class CheckLogin
     Public Function PerformLogin(ByVal server As String, ByVal port As Integer, ByVal username As String, ByVal pass As String, ByVal enablessl As Boolean, ByVal enabletls As Boolean) As Boolean
         Dim success As Boolean
         If port = 143 Or port = 993 Then
-            Dim imapl1 As New Chilkat.Imap
-            success = imapl1.UnlockComponent("YOUR-CHILKAT-UNLOCK-CODE")
-            imapl1.Port = port
-            imapl1.Ssl = enablessl
-            imapl1.StartTls = enabletls
-            success = imapl1.Connect(server)
+            Dim imap As New Chilkat.Imap
+            success = imap.UnlockComponent("YOUR-CHILKAT-UNLOCK-CODE")
+            imap.Port = port
+            imap.Ssl = enablessl
+            imap.StartTls = enabletls
+            success = imap.Connect(server)
             If (success <> True) Then
-                errordetails = ("Connection failed." & vbCrLf & imapl1.LastErrorText)
+                errordetails = ("Connection failed." & vbCrLf & imap.LastErrorText)
                 connectfailed = True
                 Return False
             Else
                 If server = "imap.mail.yahoo.com" Then
-                    Dim tmp0 As String
-                    tmp0 = imapl1.SendRawCommand("ID (" & ControlChars.Quote & "GUID" & ControlChars.Quote & " " & ControlChars.Quote & "1" & ControlChars.Quote & ")")
-                    If tmp0 = Nothing Then
-                        errordetails = ("Raw response failed." & vbCrLf & imapl1.LastErrorText)
+                    Dim idresponse As String
+                    idresponse = imap.SendRawCommand("ID (" & ControlChars.Quote & "GUID" & ControlChars.Quote & " " & ControlChars.Quote & "1" & ControlChars.Quote & ")")
+                    If idresponse = Nothing Then
+                        errordetails = ("Raw response failed." & vbCrLf & imap.LastErrorText)
                         connectfailed = True
-                        imapl1.Disconnect()
+                        imap.Disconnect()
                         Return False
                     End If
                 End If
             End If
-            success = imapl1.Login(username, pass)
+            success = imap.Login(username, pass)
             If (success <> True) Then
-                errordetails = ("Login failed." & vbCrLf & imapl1.LastErrorText)
+                errordetails = ("Login failed." & vbCrLf & imap.LastErrorText)
                 loginfailed = True
-                imapl1.Disconnect()
+                imap.Disconnect()
                 Return False
             Else
-                imapl1.Disconnect()
+                imap.Disconnect()
                 Return True
             End If
         Else
@@ -70,14 +70,11 @@ Public Class CheckLogin
     End Function
 
     Public Function GetFolderList(ByVal server As String, ByVal port As Integer, ByVal username As String, ByVal pass As String, ByVal enablessl As Boolean, ByVal enabletls As Boolean) As String
-        Dim useraccounts As String
-
         Dim imap As New Chilkat.Imap
         Dim success As Boolean = imap.UnlockComponent("YOUR-CHILKAT-UNLOCK-CODE")
 
         Dim foldernames As String = ""
 
-        Dim bUseSsl As Boolean = enablessl
         imap.Ssl = enablessl
         imap.StartTls = enabletls
 
@@ -98,10 +95,8 @@ Public Class CheckLogin
         Dim folderName As String = ""
         Dim wildcard As String = "*"
 
-        Dim bSubscribedOnly As Boolean = False
-
-        Dim bs As Chilkat.Mailboxes
-        bs = imap.ListMailboxes(folderName, wildcard)
+        Dim mailboxes As Chilkat.Mailboxes
+        mailboxes = imap.ListMailboxes(folderName, wildcard)
         If (imap.LastMethodSuccess <> True) Then
             imap.Disconnect()
             Return "Mailbox listing failed"
@@ -110,11 +105,11 @@ Public Class CheckLogin
         'just gets a list of folders.
         Dim i As Integer
 
-        For i = 0 To bs.Count - 1
+        For i = 0 To mailboxes.Count - 1
             If foldernames = "" Then
-                foldernames = bs.GetName(i)
+                foldernames = mailboxes.GetName(i)
             Else
-                foldernames = foldernames & "," & bs.GetName(i)
+                foldernames = foldernames & "," & mailboxes.GetName(i)
             End If
             
         Next i
@@ -123,20 +118,18 @@ Public Class CheckLogin
 
         success = imap.Disconnect()
         lastjobsucceded = True
-        useraccounts = foldernames
-        Return useraccounts
+        Return foldernames
 
     End Function
 
     Public Function GetFolderListOAuth(ByVal server As String, ByVal username As String, ByVal pass As String) As String
-        Dim useraccounts As String
+        Dim errortext As String
 
         Dim imap As New Chilkat.Imap
         Dim success As Boolean = imap.UnlockComponent("YOUR-CHILKAT-UNLOCK-CODE")
 
         Dim foldernames As String = ""
 
-        Dim bUseSsl As Boolean = True
         imap.Ssl = True
 
         imap.Port = 993
@@ -152,32 +145,30 @@ Public Class CheckLogin
         'sets username and pass
         success = imap.Login(username, pass)
         If (success <> True) Then
-            useraccounts = "Login Failed" & vbCrLf & imap.LastErrorText
+            errortext = "Login Failed" & vbCrLf & imap.LastErrorText
             imap.Disconnect()
-            Return useraccounts
+            Return errortext
         End If
 
         Dim folderName As String = ""
         Dim wildcard As String = "*"
 
-        Dim bSubscribedOnly As Boolean = False
-
-        Dim bs As Chilkat.Mailboxes
-        bs = imap.ListMailboxes(folderName, wildcard)
+        Dim mailboxes As Chilkat.Mailboxes
+        mailboxes = imap.ListMailboxes(folderName, wildcard)
         If (imap.LastMethodSuccess <> True) Then
-            useraccounts = "Mailbox listing failed" & vbCrLf & imap.LastErrorText
+            errortext = "Mailbox listing failed" & vbCrLf & imap.LastErrorText
             imap.Disconnect()
-            Return useraccounts
+            Return errortext
         End If
 
         'just gets a list of folders.
         Dim i As Integer
 
-        For i = 0 To bs.Count - 1
+        For i = 0 To mailboxes.Count - 1
             If foldernames = "" Then
-                foldernames = bs.GetName(i)
+                foldernames = mailboxes.GetName(i)
             Else
-                foldernames = foldernames & "," & bs.GetName(i)
+                foldernames = foldernames & "," & mailboxes.GetName(i)
             End If
 
         Next i
@@ -186,8 +177,7 @@ Public Class CheckLogin
 
         success = imap.Disconnect()
         lastjobsucceded = True
-        useraccounts = foldernames
-        Return useraccounts
+        Return foldernames
 
     End Function
 End Class
