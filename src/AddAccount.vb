@@ -52,11 +52,11 @@ Public Class AddAccount
                 ' listed again in the main window.
                 If countcheck > 0 Then
                     Dim newtreelist2child As DevExpress.XtraTreeList.Nodes.TreeListNode = Nothing
-                    Dim obj5 As New CheckAccountType
+                    Dim accounttypecheck As New CheckAccountType
                     ' This node must keep the same column order as the one added after a fresh insert:
                     ' name, server, port, encrypted password, SSL, TLS, "0", "0", account type from
                     ' the port, folders, "Plain".
-                    Form1.TreeList2.AppendNode(New Object() {LookUpEdit1.Text, TextEdit3.Text, SpinEdit1.Value, encpassword, CheckEdit1.Checked, CheckEdit4.Checked, "0", "0", obj5.returnacctype(SpinEdit1.Value), selectedfolders, "Plain"}, newtreelist2child)
+                    Form1.TreeList2.AppendNode(New Object() {LookUpEdit1.Text, TextEdit3.Text, SpinEdit1.Value, encpassword, CheckEdit1.Checked, CheckEdit4.Checked, "0", "0", accounttypecheck.returnacctype(SpinEdit1.Value), selectedfolders, "Plain"}, newtreelist2child)
                 Else
                     ' insert info into database
                     Dim SqlQuery As String = "INSERT INTO Table1 (AccName, AccPass, Popserver, Popport, EnableSSL, EnableTLS, Custom1, Custom2, Custom3) VALUES (?,?,?,'" & SpinEdit1.Value & "','" & CheckEdit1.Checked & "','" & CheckEdit4.Checked & "',?,'Plain',?)"
@@ -70,8 +70,8 @@ Public Class AddAccount
                     If rowsAffected > 0 Then
                         ' add node in treelist2
                         Dim newtreelist2child As DevExpress.XtraTreeList.Nodes.TreeListNode = Nothing
-                        Dim obj5 As New CheckAccountType
-                        Form1.TreeList2.AppendNode(New Object() {LookUpEdit1.Text, TextEdit3.Text, SpinEdit1.Value, encpassword, CheckEdit1.Checked, CheckEdit4.Checked, "0", "0", obj5.returnacctype(SpinEdit1.Value), selectedfolders, "Plain"}, newtreelist2child)
+                        Dim accounttypecheck As New CheckAccountType
+                        Form1.TreeList2.AppendNode(New Object() {LookUpEdit1.Text, TextEdit3.Text, SpinEdit1.Value, encpassword, CheckEdit1.Checked, CheckEdit4.Checked, "0", "0", accounttypecheck.returnacctype(SpinEdit1.Value), selectedfolders, "Plain"}, newtreelist2child)
                     Else
                         XtraMessageBox.Show("An error occured while entering the data into Account Store. Please contact support team to resolve the issue.", "Extract Any Mail Ultimate", MessageBoxButtons.OK)
                     End If
@@ -120,8 +120,8 @@ Public Class AddAccount
                     ' connection.
                     dr.Close()
                     ' get provider's domain from domain using MX record
-                    Dim obj8 As New GetEmailProviderFrom_MX
-                    domain = obj8.returnproviderdomain(LookUpEdit1.Text)
+                    Dim providerlookup As New GetEmailProviderFrom_MX
+                    domain = providerlookup.returnproviderdomain(LookUpEdit1.Text)
                     ' "others" means no provider was found, and no second lookup is made. If a
                     ' provider is found but has no stored row, the fields stay unchanged and no
                     ' message is shown.
@@ -177,9 +177,9 @@ Public Class AddAccount
     Private Sub SimpleButton4_Click(sender As Object, e As EventArgs) Handles SimpleButton4.Click
         If DxValidationProvider1.Validate() Then
             SplashScreenManager1.ShowWaitForm()
-            Dim obj As New CheckLogin
+            Dim loginchecker As New CheckLogin
             Dim loginresult As Boolean
-            loginresult = obj.PerformLogin(TextEdit3.Text, SpinEdit1.Value, LookUpEdit1.Text, TextEdit2.Text, CheckEdit1.Checked, CheckEdit4.Checked)
+            loginresult = loginchecker.PerformLogin(TextEdit3.Text, SpinEdit1.Value, LookUpEdit1.Text, TextEdit2.Text, CheckEdit1.Checked, CheckEdit4.Checked)
             ' The wait form is closed before any message box is shown.
             SplashScreenManager1.CloseWaitForm()
             If loginresult = True Then
@@ -187,7 +187,7 @@ Public Class AddAccount
             Else
                 ' connectfailed separates a server that could not be reached from a rejected
                 ' login.
-                If obj.connectfailed = True Then
+                If loginchecker.connectfailed = True Then
                     XtraMessageBox.Show("Connect failed. Contact with support team to get correct POP/IMAP settings.", "Extract Any Mail Ultimate", MessageBoxButtons.OK)
                 Else
                     XtraMessageBox.Show("Login failed. Check your password and try again.", "Extract Any Mail Ultimate", MessageBoxButtons.OK)
@@ -200,13 +200,13 @@ Public Class AddAccount
     Private Sub SimpleButton5_Click(sender As Object, e As EventArgs) Handles SimpleButton5.Click
         If DxValidationProvider1.Validate() Then
             SplashScreenManager1.ShowWaitForm()
-            Dim obj As New CheckLogin
+            Dim loginchecker As New CheckLogin
             Dim resultmsg As String
-            resultmsg = obj.GetFolderList(TextEdit3.Text, SpinEdit1.Value, LookUpEdit1.Text, TextEdit2.Text, CheckEdit1.Checked, CheckEdit4.Checked)
+            resultmsg = loginchecker.GetFolderList(TextEdit3.Text, SpinEdit1.Value, LookUpEdit1.Text, TextEdit2.Text, CheckEdit1.Checked, CheckEdit4.Checked)
             SplashScreenManager1.CloseWaitForm()
             ' clear folders list from checklistbox control
             CheckedListBoxControl1.Items.Clear()
-            If obj.lastjobsucceded = True Then
+            If loginchecker.lastjobsucceded = True Then
                 ' On success the result is a comma-separated folder list. Otherwise it is the
                 ' error text shown below.
                 Dim folders() As String = resultmsg.Split(",")

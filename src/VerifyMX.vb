@@ -38,7 +38,7 @@ Public Class VerifyMX
             Return False
         End If
         knowndomain.Append(domaintocheck)
-        knownmxresult.Append((domain))
+        knownmxresult.Append(domain)
         Return True
 
     End Function
